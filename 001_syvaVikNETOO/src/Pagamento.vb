@@ -1,0 +1,29 @@
+Imports System.Math
+
+Public Class Pagamento
+    Private dblValorPrincipal As Double
+    Private dblTaxa As Double
+    Private intNumeroDePagamentos As Integer
+    Private dblPagamento As Double
+
+    Function calculaPagamento()
+        'Transforma a taxa de percentual para valor.
+        dblTaxa = dblTaxa / 100
+        ' Fixed-payment formula: 1000 at 10 per period over 2 payments gives 1000 × 0.1 / (1 −
+        ' 1.1^−2) ≈ 576.19. A zero rate gives 0 / 0, which is NaN.
+        dblPagamento = dblValorPrincipal * (dblTaxa / (1 - Pow(1 + dblTaxa, -intNumeroDePagamentos)))
+        Return dblPagamento
+    End Function
+
+    Function setValorPrincipal(ByVal parValorPrincipal As Single)
+        dblValorPrincipal = parValorPrincipal
+    End Function
+
+    Function setTaxa(ByVal parTaxa As Single)
+        dblTaxa = parTaxa
+    End Function
+
+    Function setNumeroDePagamentos(ByVal parNumeroDePagamentos As Integer)
+        intNumeroDePagamentos = parNumeroDePagamentos
+    End Function
+End Class

@@ -1,0 +1,51 @@
+Partial Public Class frmPrincipal
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call
+
+    End Sub
+
+    Private Sub mnuPagamento_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPagamento.Click
+        Dim frmExemplo As New frmPagamento
+
+        ' ShowDialog is modal, so the main window waits here until the payment form closes.
+        frmExemplo.ShowDialog()
+    End Sub
+
+    Private Sub mnuConverteDolar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuConverteDolar.Click
+        Dim frmSupremoDolar As New frmConverteDolar
+
+        ' Show is modeless and each click builds a new form, so several converters can be open at
+        ' once.
+        frmSupremoDolar.Show()
+    End Sub
+
+    Private Sub MnuConveteDolarVariavel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuConveteDolarVariavel.Click
+        Dim frmMeuDolar As New frmConverteDolarVariavel
+
+        frmMeuDolar.Show()
+    End Sub
+
+    Private Sub mnuSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSair.Click
+        ' This closes only this window; the forms opened with Show are given no owner here.
+        Me.Close()
+    End Sub
+
+    Private Sub nmuNotasStatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nmuNotasStatus.Click
+        Dim frmNotasSemFaltas As New frmNotasStatus
+
+        frmNotasSemFaltas.Show()
+    End Sub
+
+    Private Sub mnuNotasFaltasStatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNotasFaltasStatus.Click
+        Dim frmNotasComFaltas As New frmNotasFaltasStatus
+
+        frmNotasComFaltas.Show()
+    End Sub
+
+End Class
