@@ -119,7 +119,8 @@ Public Class WelraVexTestes
             {principal.mnuConverteDolar, GetType(frmConverteDolar)},
             {principal.MnuConveteDolarVariavel, GetType(frmConverteDolarVariavel)},
             {principal.nmuNotasStatus, GetType(frmNotasStatus)},
-            {principal.mnuNotasFaltasStatus, GetType(frmNotasFaltasStatus)}}
+            {principal.mnuNotasFaltasStatus, GetType(frmNotasFaltasStatus)},
+            {principal.mnuStatusEscolar, GetType(frmNotasFaltasStatus)}}
         For Each menu In menus
             Dim antes = FormulariosVisiveis()
             menu.Key.PerformClick()

@@ -48,4 +48,10 @@ Partial Public Class frmPrincipal
         frmNotasComFaltas.Show()
     End Sub
 
+    Private Sub mnuStatusEscolar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStatusEscolar.Click
+        Dim frmStatusEscolar As New frmNotasFaltasStatus
+
+        frmStatusEscolar.Show()
+    End Sub
+
 End Class
