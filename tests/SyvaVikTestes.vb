@@ -18,6 +18,13 @@ Public Class SyvaVikTestes
             frm.btnCalcular.PerformClick()
 
             Assert.Equal("576.19", frm.txtPagamento.Text)
+
+            ' Without interest the principal is split evenly.
+            frm.txtValorPrincipal.Text = "1200,60"
+            frm.txtTaxa.Text = "0"
+            frm.txtNumeroDePagamentos.Text = "12"
+            frm.btnCalcular.PerformClick()
+            Assert.Equal("100.05", frm.txtPagamento.Text)
         End Using
     End Sub
 
@@ -31,6 +38,10 @@ Public Class SyvaVikTestes
 
             Assert.Equal("6.2", frm.txtMedia.Text)
             Assert.Equal("Aprovado(a)", frm.txtStatus.Text)
+
+            frm.txtNota2Sem.Text = "7,5"
+            frm.btnCalcular.PerformClick()
+            Assert.Equal("6.5", frm.txtMedia.Text)
         End Using
     End Sub
 
@@ -58,11 +69,19 @@ Public Class SyvaVikTestes
             frm.txtValorEmReal.Text = ""
             Dim pergunta = RespondeDialogo(AddressOf frm.btnCalcular.PerformClick,
                 Sub(f)
-                    f.Controls.OfType(Of TextBox)().Single().Text = "4"
+                    f.Controls.OfType(Of TextBox)().Single().Text = "4.5"
                     f.AcceptButton.PerformClick()
                 End Sub)
             Assert.Equal("Valor do Dolar", pergunta.Text)
-            Assert.Equal("40", frm.txtValorEmReal.Text)
+            Assert.Equal("45", frm.txtValorEmReal.Text)
+
+            ' With Brazilian settings the amount is typed with a decimal comma, and the prompt
+            ' offers the last rate as "4,5": accepting it keeps the fraction.
+            Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("pt-BR")
+            frm.txtValorEmDolar.Text = "10,5"
+            frm.txtValorEmReal.Text = ""
+            RespondeDialogo(AddressOf frm.btnCalcular.PerformClick, Sub(f) f.AcceptButton.PerformClick())
+            Assert.Equal("47,25", frm.txtValorEmReal.Text)
         End Using
     End Sub
 

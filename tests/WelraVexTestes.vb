@@ -8,15 +8,22 @@ Public Class WelraVexTestes
     End Sub
 
     <Fact>
-    Public Sub Pagamento_calcula_a_prestacao_arredondada()
+    Public Sub Pagamento_calcula_a_prestacao_com_centavos()
         Using frm As New frmPagamento
             frm.Show()
-            frm.txtValorPrincipal.Text = "1000"
+            frm.txtValorPrincipal.Text = "1000.50"
             frm.txtTaxa.Text = "1"
             frm.txtNumeroDePagamentos.Text = "12"
             frm.btnCalcular.PerformClick()
+            Assert.Equal("88.89", frm.txtPagamento.Text)
 
-            Assert.Equal("89", frm.txtPagamento.Text)
+            ' Without interest, typed as 0 or left empty, the principal is split evenly.
+            frm.txtValorPrincipal.Text = "1200"
+            For Each taxa In {"0", ""}
+                frm.txtTaxa.Text = taxa
+                frm.btnCalcular.PerformClick()
+                Assert.Equal("100.00", frm.txtPagamento.Text)
+            Next
         End Using
     End Sub
 
@@ -32,6 +39,11 @@ Public Class WelraVexTestes
             frm.txtValorEmReal.Text = "25"
             frm.btnCalcular.PerformClick()
             Assert.Equal("10", frm.txtValorEmDolar.Text)
+
+            frm.txtValorEmDolar.Text = "10,5"
+            frm.txtValorEmReal.Text = ""
+            frm.btnCalcular.PerformClick()
+            Assert.Equal("26.25", frm.txtValorEmReal.Text)
         End Using
     End Sub
 
@@ -70,6 +82,13 @@ Public Class WelraVexTestes
             frm.txtValorEmReal.Text = "50"
             CalculaConfirmandoTaxa(frm, "4")
             Assert.Equal("12.5", frm.txtValorEmDolar.Text)
+
+            ' With Brazilian settings the amount and the rate are typed with a decimal comma.
+            Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("pt-BR")
+            frm.txtValorEmDolar.Text = "10,5"
+            frm.txtValorEmReal.Text = ""
+            CalculaConfirmandoTaxa(frm, "2,5")
+            Assert.Equal("26,25", frm.txtValorEmReal.Text)
         End Using
     End Sub
 
@@ -87,6 +106,10 @@ Public Class WelraVexTestes
             frm.btnCalcular.PerformClick()
             Assert.Equal("5.60", frm.txtMedia.Text)
             Assert.Equal("Reprovado(a)", frm.txtStatus.Text)
+
+            frm.txtNota2Sem.Text = "7,5"
+            frm.btnCalcular.PerformClick()
+            Assert.Equal("6.50", frm.txtMedia.Text)
         End Using
     End Sub
 
@@ -104,6 +127,10 @@ Public Class WelraVexTestes
             frm.txtPercentualDeFaltas.Text = "25"
             frm.btnCalcular.PerformClick()
             Assert.Equal("Aprovado(a)", frm.txtStatus.Text)
+
+            frm.txtPercentualDeFaltas.Text = "25,5"
+            frm.btnCalcular.PerformClick()
+            Assert.Equal("Reprovado(a) por faltas", frm.txtStatus.Text)
         End Using
     End Sub
 

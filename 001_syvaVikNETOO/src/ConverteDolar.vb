@@ -35,11 +35,11 @@ Public Class ConverteDolar
 
     End Sub
 
-    Public Sub setValorEmDolar(ByVal parValorEmDolar As Single)
+    Public Sub setValorEmDolar(ByVal parValorEmDolar As Double)
         dblValorEmDolar = parValorEmDolar
     End Sub
 
-    Public Sub setValorEmReal(ByVal parValorEmReal As Single)
+    Public Sub setValorEmReal(ByVal parValorEmReal As Double)
         dblValorEmReal = parValorEmReal
     End Sub
 

@@ -8,10 +8,14 @@ Public Class Pagamento
 
     Function calculaPagamento()
         'Transforma a taxa de percentual para valor.
-        dblTaxa = dblTaxa / 100
+        Dim dblTaxaDecimal As Double = dblTaxa / 100
         ' Fixed-payment formula: 1000 at 10 per period over 2 payments gives 1000 × 0.1 / (1 −
-        ' 1.1^−2) ≈ 576.19. A zero rate gives 0 / 0, which is NaN.
-        dblPagamento = dblValorPrincipal * (dblTaxa / (1 - Pow(1 + dblTaxa, -intNumeroDePagamentos)))
+        ' 1.1^−2) ≈ 576.19. A zero rate splits the principal evenly.
+        If dblTaxaDecimal = 0 Then
+            dblPagamento = dblValorPrincipal / intNumeroDePagamentos
+        Else
+            dblPagamento = dblValorPrincipal * (dblTaxaDecimal / (1 - Pow(1 + dblTaxaDecimal, -intNumeroDePagamentos)))
+        End If
         Return dblPagamento
     End Function
 

@@ -12,8 +12,8 @@ Public Class frmConverteDolarInput
     Private Sub btnCalcular_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalcular.Click
 
         ' Val gives 0 for blank or non-numeric text, so such a field counts as not entered.
-        objConverteDolar.setValorEmDolar(Val(txtValorEmDolar.Text))
-        objConverteDolar.setValorEmReal(Val(txtValorEmReal.Text))
+        objConverteDolar.setValorEmDolar(Val(txtValorEmDolar.Text.Replace(",", ".")))
+        objConverteDolar.setValorEmReal(Val(txtValorEmReal.Text.Replace(",", ".")))
 
         ' Consistir
         If (objConverteDolar.getValorEmDolar = 0) And (objConverteDolar.getValorEmReal = 0) Then
@@ -24,9 +24,9 @@ Public Class frmConverteDolarInput
             Else
                 ' Checked by default, so the rate is asked for unless the user clears the box.
                 If chkConfirmaSolicitaValorDoDolar.Checked Then
-                    ' The prompt offers the last rate typed, which is zero on first use. Text that
-                    ' does not start with a number gives 0.
-                    dblValorDoDolar = Val(InputBox("Digite o Valor Atual do Dolar", "Valor do Dolar", dblValorDoDolar))
+                    ' The prompt offers the last rate typed, which is zero on first use, in the
+                    ' current culture. Text that does not start with a number gives 0.
+                    dblValorDoDolar = Val(InputBox("Digite o Valor Atual do Dolar", "Valor do Dolar", dblValorDoDolar).Replace(",", "."))
                     objConverteDolar.converteDolar(dblValorDoDolar)
                 Else
                     objConverteDolar.converteDolar()

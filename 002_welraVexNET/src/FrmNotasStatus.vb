@@ -9,7 +9,7 @@ Public Class frmNotasStatus
     End Sub
 
     ''' <summary>
-    ''' Val reads leading digits with "." as the decimal point, so empty text counts as 0. Grades 5
+    ''' Val reads leading digits with "." or "," as the decimal point, so empty text counts as 0. Grades 5
     ''' and 7 give (20 + 42) / 10 = 6.20, which passes; exactly 6 also passes.
     ''' </summary>
     Private Sub btnCalcular_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalcular.Click
@@ -17,10 +17,10 @@ Public Class frmNotasStatus
         Dim nota1Sem, nota2Sem, media As Double
         Dim status As String
         'Lê a nota do primeiro semestre (entrada)
-        nota1Sem = Val(txtNota1Sem.Text)
+        nota1Sem = Val(txtNota1Sem.Text.Replace(",", "."))
 
         'Lê a nota do segundo  semestre (entrada)
-        nota2Sem = Val(txtNota2Sem.Text)
+        nota2Sem = Val(txtNota2Sem.Text.Replace(",", "."))
 
         'Calcula a média ponderada (processamento)
         media = (4 * nota1Sem + 6 * nota2Sem) / 10

@@ -10,30 +10,31 @@ Public Class frmPagamento
     End Sub
 
     ''' <summary>
-    ''' The text boxes convert implicitly, so empty or non-numeric input throws instead of reading
-    ''' 0.
+    ''' The text boxes are read in the current culture; empty or non-numeric input reads as 0.
     ''' </summary>
     Private Sub btnCalcular_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalcular.Click
-        Dim valorPrincipal As Long
-        ' Long rounds the payment to a whole number: 1000 at 1 with 12 payments gives about 88.85,
-        ' shown as 89.
-        Dim pagamento As Long
+        Dim valorPrincipal As Double
+        Dim pagamento As Double
         Dim taxa As Single
         Dim numeroDePagamentos As Integer
 
         'Lê os dados de entrada
-        valorPrincipal = txtValorPrincipal.Text
-        taxa = txtTaxa.Text
-        numeroDePagamentos = txtNumeroDePagamentos.Text
+        Double.TryParse(txtValorPrincipal.Text, valorPrincipal)
+        Single.TryParse(txtTaxa.Text, taxa)
+        Integer.TryParse(txtNumeroDePagamentos.Text, numeroDePagamentos)
 
         'Converte a taxa para decimal
         taxa = taxa / 100
 
         'Calcula o valor do pagamento (processamento)
-        pagamento = valorPrincipal * (taxa / (1 - (1 + taxa) ^ -numeroDePagamentos))
+        If taxa = 0 Then
+            pagamento = valorPrincipal / numeroDePagamentos
+        Else
+            pagamento = valorPrincipal * (taxa / (1 - (1 + taxa) ^ -numeroDePagamentos))
+        End If
 
         'Mostra o resultado (saída)
-        txtPagamento.Text = pagamento
+        txtPagamento.Text = Format(pagamento, "#,##0.00")
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -5,8 +5,8 @@ Public Class frmConverteDolar
         Dim valorDolar, valorReal As Single
 
         valorFixoDolar = 2.5
-        valorDolar = Val(txtValorEmDolar.Text)
-        valorReal = Val(txtValorEmReal.Text)
+        valorDolar = Val(txtValorEmDolar.Text.Replace(",", "."))
+        valorReal = Val(txtValorEmReal.Text.Replace(",", "."))
 
         ' Val returns 0 for empty or non-numeric text, so unparsable input also triggers this
         ' warning.

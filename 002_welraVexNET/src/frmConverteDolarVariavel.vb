@@ -30,10 +30,10 @@ Public Class frmConverteDolarVariavel
         Dim sngValorEmDolar As Single
         Dim sngValorEmReal As Single
 
-        ' Val reads only the leading number, with a period as decimal separator; text that is not
-        ' a number counts as zero.
-        sngValorEmDolar = Val(txtValorEmDolar.Text)
-        sngValorEmReal = Val(txtValorEmReal.Text)
+        ' A decimal comma is read as a period; Val reads only the leading number, and text that is
+        ' not a number counts as zero.
+        sngValorEmDolar = Val(txtValorEmDolar.Text.Replace(",", "."))
+        sngValorEmReal = Val(txtValorEmReal.Text.Replace(",", "."))
 
         ' When both fields hold a value, no branch below runs and nothing is shown.
         If sngValorEmDolar = 0 And sngValorEmReal = 0 Then

@@ -18,9 +18,9 @@ Public Class frmNotasFaltasStatus
         Dim sngMediaDoAluno As Double
         Dim strStatusDoAluno As String
 
-        sngNota1Sem = Val(txtNota1Sem.Text)
-        sngNota2Sem = Val(txtNota2Sem.Text)
-        sngPercentualDeFaltas = Val(txtPercentualDeFaltas.Text)
+        sngNota1Sem = Val(txtNota1Sem.Text.Replace(",", "."))
+        sngNota2Sem = Val(txtNota2Sem.Text.Replace(",", "."))
+        sngPercentualDeFaltas = Val(txtPercentualDeFaltas.Text.Replace(",", "."))
 
         ' The first semester weighs 4 and the second 6. Example: 5 and 7 give (20 + 42) / 10 =
         ' 6.2.

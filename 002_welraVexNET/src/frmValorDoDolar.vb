@@ -11,8 +11,8 @@ Partial Public Class frmValorDoDolar
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
-        ' Val stops at the first non-numeric character: "5.20" gives 5.2, "5,20" gives 5.
-        sngValorDoDolar = Val(txtValorDoDolar.Text)
+        ' A decimal comma is read as a period: "5.20" and "5,20" both give 5.2.
+        sngValorDoDolar = Val(txtValorDoDolar.Text.Replace(",", "."))
         frmDeclaraDolar.Close()
     End Sub
 End Class
