@@ -144,8 +144,8 @@ Public Class WelraVexTestes
 
         Dim menus As New Dictionary(Of MenuItem, Type) From {
             {principal.mnuConverteDolar, GetType(frmConverteDolar)},
-            {principal.MnuConveteDolarVariavel, GetType(frmConverteDolarVariavel)},
-            {principal.nmuNotasStatus, GetType(frmNotasStatus)},
+            {principal.mnuConverteDolarVariavel, GetType(frmConverteDolarVariavel)},
+            {principal.mnuNotasStatus, GetType(frmNotasStatus)},
             {principal.mnuNotasFaltasStatus, GetType(frmNotasFaltasStatus)},
             {principal.mnuStatusEscolar, GetType(frmNotasFaltasStatus)}}
         For Each menu In menus
@@ -156,7 +156,7 @@ Public Class WelraVexTestes
             aberto.Close()
         Next
 
-        principal.MenuSair.PerformClick()
+        principal.mnuSair.PerformClick()
         Assert.True(principal.IsDisposed)
     End Sub
 

@@ -21,31 +21,31 @@ Partial Public Class frmPrincipal
     Friend WithEvents mnuCalculadoras As System.Windows.Forms.MenuItem
     Friend WithEvents mnuPagamento As System.Windows.Forms.MenuItem
     Friend WithEvents mnuConverteDolar As System.Windows.Forms.MenuItem
-    Friend WithEvents MnuConveteDolarVariavel As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuConverteDolarVariavel As System.Windows.Forms.MenuItem
     Friend WithEvents mnuPrincipal As System.Windows.Forms.MainMenu
     Friend WithEvents mnuStatusEscolar As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuSair As System.Windows.Forms.MenuItem
-    Friend WithEvents nmuNotasStatus As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuSair As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuNotasStatus As System.Windows.Forms.MenuItem
     Friend WithEvents mnuNotasFaltasStatus As System.Windows.Forms.MenuItem
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.mnuPrincipal = New System.Windows.Forms.MainMenu
         Me.mnuCalculadoras = New System.Windows.Forms.MenuItem
         Me.mnuPagamento = New System.Windows.Forms.MenuItem
         Me.mnuConverteDolar = New System.Windows.Forms.MenuItem
-        Me.MnuConveteDolarVariavel = New System.Windows.Forms.MenuItem
+        Me.mnuConverteDolarVariavel = New System.Windows.Forms.MenuItem
         Me.mnuStatusEscolar = New System.Windows.Forms.MenuItem
-        Me.nmuNotasStatus = New System.Windows.Forms.MenuItem
+        Me.mnuNotasStatus = New System.Windows.Forms.MenuItem
         Me.mnuNotasFaltasStatus = New System.Windows.Forms.MenuItem
-        Me.MenuSair = New System.Windows.Forms.MenuItem
+        Me.mnuSair = New System.Windows.Forms.MenuItem
         '
         'mnuPrincipal
         '
-        Me.mnuPrincipal.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuCalculadoras, Me.mnuStatusEscolar, Me.MenuSair})
+        Me.mnuPrincipal.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuCalculadoras, Me.mnuStatusEscolar, Me.mnuSair})
         '
         'mnuCalculadoras
         '
         Me.mnuCalculadoras.Index = 0
-        Me.mnuCalculadoras.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuPagamento, Me.mnuConverteDolar, Me.MnuConveteDolarVariavel})
+        Me.mnuCalculadoras.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuPagamento, Me.mnuConverteDolar, Me.mnuConverteDolarVariavel})
         Me.mnuCalculadoras.Text = "&Calculadoras"
         '
         'mnuPagamento
@@ -58,31 +58,31 @@ Partial Public Class frmPrincipal
         Me.mnuConverteDolar.Index = 1
         Me.mnuConverteDolar.Text = "&Converte Dólar"
         '
-        'MnuConveteDolarVariavel
+        'mnuConverteDolarVariavel
         '
-        Me.MnuConveteDolarVariavel.Index = 2
-        Me.MnuConveteDolarVariavel.Text = "Converte Dólar &Variável"
+        Me.mnuConverteDolarVariavel.Index = 2
+        Me.mnuConverteDolarVariavel.Text = "Converte Dólar &Variável"
         '
         'mnuStatusEscolar
         '
         Me.mnuStatusEscolar.Index = 1
-        Me.mnuStatusEscolar.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.nmuNotasStatus, Me.mnuNotasFaltasStatus})
+        Me.mnuStatusEscolar.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuNotasStatus, Me.mnuNotasFaltasStatus})
         Me.mnuStatusEscolar.Text = "S&tatus"
         '
-        'nmuNotasStatus
+        'mnuNotasStatus
         '
-        Me.nmuNotasStatus.Index = 0
-        Me.nmuNotasStatus.Text = "&Notas Status"
+        Me.mnuNotasStatus.Index = 0
+        Me.mnuNotasStatus.Text = "&Notas Status"
         '
         'mnuNotasFaltasStatus
         '
         Me.mnuNotasFaltasStatus.Index = 1
         Me.mnuNotasFaltasStatus.Text = "Notas &Faltas Status"
         '
-        'MenuSair
+        'mnuSair
         '
-        Me.MenuSair.Index = 2
-        Me.MenuSair.Text = "&Sair"
+        Me.mnuSair.Index = 2
+        Me.mnuSair.Text = "&Sair"
         '
         'frmPrincipal
         '

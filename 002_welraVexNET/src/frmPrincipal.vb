@@ -11,32 +11,32 @@ Partial Public Class frmPrincipal
     End Sub
 
     Private Sub mnuPagamento_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPagamento.Click
-        Dim frmExemplo As New frmPagamento
+        Dim frmCalculaPagamento As New frmPagamento
 
         ' ShowDialog is modal, so the main window waits here until the payment form closes.
-        frmExemplo.ShowDialog()
+        frmCalculaPagamento.ShowDialog()
     End Sub
 
     Private Sub mnuConverteDolar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuConverteDolar.Click
-        Dim frmSupremoDolar As New frmConverteDolar
+        Dim frmDolarFixo As New frmConverteDolar
 
         ' Show is modeless and each click builds a new form, so several converters can be open at
         ' once.
-        frmSupremoDolar.Show()
+        frmDolarFixo.Show()
     End Sub
 
-    Private Sub MnuConveteDolarVariavel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuConveteDolarVariavel.Click
-        Dim frmMeuDolar As New frmConverteDolarVariavel
+    Private Sub mnuConverteDolarVariavel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuConverteDolarVariavel.Click
+        Dim frmDolarVariavel As New frmConverteDolarVariavel
 
-        frmMeuDolar.Show()
+        frmDolarVariavel.Show()
     End Sub
 
-    Private Sub mnuSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSair.Click
+    Private Sub mnuSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSair.Click
         ' This closes only this window; the forms opened with Show are given no owner here.
         Me.Close()
     End Sub
 
-    Private Sub nmuNotasStatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nmuNotasStatus.Click
+    Private Sub mnuNotasStatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNotasStatus.Click
         Dim frmNotasSemFaltas As New frmNotasStatus
 
         frmNotasSemFaltas.Show()
