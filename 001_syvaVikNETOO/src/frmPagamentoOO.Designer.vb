@@ -24,8 +24,8 @@ Partial Class frmPagamentoOO
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-   Friend WithEvents Label3 As System.Windows.Forms.Label
-   Friend WithEvents Button1 As System.Windows.Forms.Button
+   Friend WithEvents lblNumeroDePagamentos As System.Windows.Forms.Label
+   Friend WithEvents btnSair As System.Windows.Forms.Button
    Friend WithEvents lblValorPrincipal As System.Windows.Forms.Label
    Friend WithEvents lblTaxa As System.Windows.Forms.Label
    Friend WithEvents txtValorPrincipal As System.Windows.Forms.TextBox
@@ -40,11 +40,11 @@ Partial Class frmPagamentoOO
    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.lblValorPrincipal = New System.Windows.Forms.Label
         Me.lblTaxa = New System.Windows.Forms.Label
-        Me.Label3 = New System.Windows.Forms.Label
+        Me.lblNumeroDePagamentos = New System.Windows.Forms.Label
         Me.txtValorPrincipal = New System.Windows.Forms.TextBox
         Me.txtTaxa = New System.Windows.Forms.TextBox
         Me.txtNumeroDePagamentos = New System.Windows.Forms.TextBox
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.btnSair = New System.Windows.Forms.Button
         Me.btnCalcular = New System.Windows.Forms.Button
         Me.lblPagamento = New System.Windows.Forms.Label
         Me.txtPagamento = New System.Windows.Forms.TextBox
@@ -68,14 +68,14 @@ Partial Class frmPagamentoOO
         Me.lblTaxa.Text = "Taxa (% ao ano)"
         Me.lblTaxa.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'Label3
+        'lblNumeroDePagamentos
         '
-        Me.Label3.Location = New System.Drawing.Point(16, 120)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(128, 23)
-        Me.Label3.TabIndex = 2
-        Me.Label3.Text = "Número de pagamentos"
-        Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblNumeroDePagamentos.Location = New System.Drawing.Point(16, 120)
+        Me.lblNumeroDePagamentos.Name = "lblNumeroDePagamentos"
+        Me.lblNumeroDePagamentos.Size = New System.Drawing.Size(128, 23)
+        Me.lblNumeroDePagamentos.TabIndex = 2
+        Me.lblNumeroDePagamentos.Text = "Número de pagamentos"
+        Me.lblNumeroDePagamentos.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'txtValorPrincipal
         '
@@ -101,13 +101,13 @@ Partial Class frmPagamentoOO
         Me.txtNumeroDePagamentos.TabIndex = 5
         Me.txtNumeroDePagamentos.Text = ""
         '
-        'Button1
+        'btnSair
         '
-        Me.Button1.Location = New System.Drawing.Point(16, 160)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(136, 23)
-        Me.Button1.TabIndex = 6
-        Me.Button1.Text = "&Sair"
+        Me.btnSair.Location = New System.Drawing.Point(16, 160)
+        Me.btnSair.Name = "btnSair"
+        Me.btnSair.Size = New System.Drawing.Size(136, 23)
+        Me.btnSair.TabIndex = 6
+        Me.btnSair.Text = "&Sair"
         '
         'btnCalcular
         '
@@ -141,11 +141,11 @@ Partial Class frmPagamentoOO
         Me.Controls.Add(Me.txtPagamento)
         Me.Controls.Add(Me.lblPagamento)
         Me.Controls.Add(Me.btnCalcular)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnSair)
         Me.Controls.Add(Me.txtNumeroDePagamentos)
         Me.Controls.Add(Me.txtTaxa)
         Me.Controls.Add(Me.txtValorPrincipal)
-        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.lblNumeroDePagamentos)
         Me.Controls.Add(Me.lblTaxa)
         Me.Controls.Add(Me.lblValorPrincipal)
         Me.Name = "frmPagamentoOO"

@@ -37,7 +37,7 @@ Public Class frmPagamento
         txtPagamento.Text = Format(pagamento, "#,##0.00")
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSair.Click
         'Fecha o formulário
         Close()
     End Sub
