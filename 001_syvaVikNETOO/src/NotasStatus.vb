@@ -5,23 +5,23 @@ Public Class NotasStatus
     Private dblMedia As Double
     Private strStatus As String
 
-    Function setNota1Sem(ByVal parNota1Sem As Double)
+    Sub setNota1Sem(ByVal parNota1Sem As Double)
 
         dblNota1Sem = parNota1Sem
 
-    End Function
+    End Sub
 
-    Function setNota2Sem(ByVal parNota2Sem As Double)
+    Sub setNota2Sem(ByVal parNota2Sem As Double)
 
         dblNota2Sem = parNota2Sem
 
-    End Function
+    End Sub
 
-    Function setPercentualDeFaltas(ByVal parPercentualDeFaltas As Double)
+    Sub setPercentualDeFaltas(ByVal parPercentualDeFaltas As Double)
 
         dblPercentualDeFaltas = parPercentualDeFaltas
 
-    End Function
+    End Sub
 
     Function calculaMedia()
 

@@ -19,15 +19,15 @@ Public Class Pagamento
         Return dblPagamento
     End Function
 
-    Function setValorPrincipal(ByVal parValorPrincipal As Single)
+    Sub setValorPrincipal(ByVal parValorPrincipal As Single)
         dblValorPrincipal = parValorPrincipal
-    End Function
+    End Sub
 
-    Function setTaxa(ByVal parTaxa As Single)
+    Sub setTaxa(ByVal parTaxa As Single)
         dblTaxa = parTaxa
-    End Function
+    End Sub
 
-    Function setNumeroDePagamentos(ByVal parNumeroDePagamentos As Integer)
+    Sub setNumeroDePagamentos(ByVal parNumeroDePagamentos As Integer)
         intNumeroDePagamentos = parNumeroDePagamentos
-    End Function
+    End Sub
 End Class
